@@ -1,0 +1,29 @@
+Public Class AccountStore
+
+    Private Sub AccountStore_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' ClearBeforeFill is set, so each load replaces the grid rows instead of appending
+        ' duplicates.
+        Me.Table1TableAdapter.Fill(Me.AccountStoreDataSet.Table1)
+    End Sub
+
+    Private Sub DataGridViewX1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewX1.CellContentClick
+        Try
+            ' Column 0 is the link column whose empty cells show "Add This"; clicks in any other
+            ' column do nothing.
+            If e.ColumnIndex = 0 Then
+                Dim rowIndex As String = e.RowIndex
+                Dim accountName, accountPassword, popServer, popPort As String
+
+                accountName = CType(Me.DataGridViewX1.Rows(rowIndex).Cells(2).Value, String)
+                popServer = CType(Me.DataGridViewX1.Rows(rowIndex).Cells(3).Value, String)
+                accountPassword = CType(Me.DataGridViewX1.Rows(rowIndex).Cells(4).Value, String)
+                popPort = CType(Me.DataGridViewX1.Rows(rowIndex).Cells(5).Value, String)
+
+                MsgBox("Successfully added for extraction.")
+
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+End Class
