@@ -155,8 +155,8 @@ Public Class GetEmailFromAccount
                             Continue For
                         End If
                         emailarray.Append(bouncedetail)
-                        ' Messages are only flagged here and are removed by ExpungeAndClose after
-                        ' all mailboxes are scanned. A failed flag is recorded but does not stop
+                        ' Messages are only flagged here and are removed by ExpungeAndClose once
+                        ' their mailbox is scanned. A failed flag is recorded but does not stop
                         ' the scan.
                         If My.Settings.Processlog Then
                             Dim deleted As Boolean = imap1.SetMailFlag(email, "Deleted", 1)
@@ -180,11 +180,11 @@ Public Class GetEmailFromAccount
                     count = totalmcount - I + 1
                 End If
             Loop
+            ' Expunges only when messages may have been flagged.
+            If My.Settings.Processlog Then
+                imap1.ExpungeAndClose()
+            End If
         Next J
-        ' Expunges only when messages may have been flagged.
-        If My.Settings.Processlog Then
-            imap1.ExpungeAndClose()
-        End If
         imap1.Disconnect()
     End Sub
     Private Sub imap1_OnPercentDone(ByVal sender As Object, ByVal args As Chilkat.PercentDoneEventArgs) Handles imap1.OnPercentDone

@@ -42,6 +42,7 @@ Public Class SelectAccount
 
     Private Sub AddAccount_Executed(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddAccountcmd.Executed
         AddAccount1.ShowDialog(Me)
+        Me.Table1TableAdapter.Fill(Me.AccountStoreDataSet.Table1)
     End Sub
 
     Private Sub EditAccountcmd_Executed(ByVal sender As Object, ByVal e As System.EventArgs) Handles EditAccountcmd.Executed
@@ -90,6 +91,7 @@ Public Class SelectAccount
 
     Private Sub ButtonItem10_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonItem10.Click
         ImportBulk.ShowDialog(Me)
+        Me.Table1TableAdapter.Fill(Me.AccountStoreDataSet.Table1)
     End Sub
 
     Public Sub New()

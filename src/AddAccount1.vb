@@ -1,0 +1,23 @@
+Public Class AddAccount1
+
+    ''' <summary>
+    ''' Saves the account to the store with its password encrypted, then closes.
+    ''' </summary>
+    Protected Overridable Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
+        If TextBoxX1.Text = "" OrElse TextBoxX2.Text = "" OrElse TextBoxX3.Text = "" Then
+            MsgBox("Please enter the account name, password and server.")
+            Exit Sub
+        End If
+        Dim adapter As New AccountStoreDataSetTableAdapters.Table1TableAdapter
+        adapter.Insert(TextBoxX1.Text, Crypto.Encrypt(TextBoxX2.Text, "astgd"), TextBoxX3.Text, IntegerInput1.Value, CheckBoxX1.Checked.ToString, IIf(ComboBoxEx1.SelectedIndex = 0, "IMAP", "POP"), "", "")
+        Me.Close()
+    End Sub
+
+    Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
+        MsgBox(CheckPopaccount.Checkpopaccount1(TextBoxX3.Text, TextBoxX1.Text, TextBoxX2.Text, IntegerInput1.Value, CheckBoxX1.Checked))
+    End Sub
+
+    Private Sub ButtonX3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX3.Click
+        Me.Close()
+    End Sub
+End Class

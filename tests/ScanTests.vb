@@ -1,0 +1,103 @@
+Public Class ScanTests
+
+    Private Class Outcome
+        Public Records As New List(Of String)
+        Public Success As Boolean
+        Public Errors As String
+    End Class
+
+    ''' <summary>Runs one scanner as the main window does and keeps what it reports.</summary>
+    Private Function Scan(ByVal imap As Boolean, ByVal detail As String) As Outcome
+        Dim result As New Outcome
+        Dim keep = Sub(list As Chilkat.StringArray)
+                       For i As Integer = 0 To list.Count - 1
+                           result.Records.Add(list.GetString(i))
+                       Next
+                   End Sub
+        Dim scanner As Object
+        If imap Then
+            Dim imapScanner As New GetEmailFromAccount(detail)
+            AddHandler imapScanner.Sendresult, keep
+            scanner = imapScanner
+        Else
+            Dim popScanner As New GetEmailFromAccountPop(detail)
+            AddHandler popScanner.Sendresult, keep
+            scanner = popScanner
+        End If
+        scanner.Getemailbundle()
+        result.Success = scanner.Issuccess
+        result.Errors = scanner.Errordetails
+        scanner.Dispose()
+        result.Records.Sort()
+        Return result
+    End Function
+
+    Private ReadOnly Expected As String() = {
+        "away@example.com,Auto-Reply,test,Out of Office: Re: News,I am away this week.",
+        "full@example.com,Soft Bounce,test,Delivery Status Notification 4.2.2,smtp; 4.2.2 mailbox says no",
+        "gone@example.com,Hard Bounce,test,Delivery Status Notification 5.1.1,smtp; 5.1.1 mailbox says no"}
+
+    <Fact>
+    Public Sub ImapScanReportsBouncesOfEveryMailboxAndDeletesThem()
+        Mailbox.Seed({Mailbox.Hard, Mailbox.Ordinary}, {Mailbox.Soft, Mailbox.AutoReply})
+        My.Settings.Processlog = True
+        Dim result As Outcome = Scan(True, Mailbox.Detail)
+        Assert.True(result.Success, result.Errors)
+        Assert.Equal(Expected, result.Records)
+        Assert.Equal({"Lunch"}, Mailbox.Subjects("INBOX"))
+        Assert.Empty(Mailbox.Subjects("Reports"))
+    End Sub
+
+    <Fact>
+    Public Sub PopScanReportsBouncesAndDeletesThemOnlyWithProcesslog()
+        Mailbox.Seed({Mailbox.Hard, Mailbox.Soft, Mailbox.AutoReply, Mailbox.Ordinary})
+        My.Settings.Processlog = False
+        Dim result As Outcome = Scan(False, "test,127.0.0.1,110,test,False")
+        Assert.True(result.Success, result.Errors)
+        Assert.Equal(Expected, result.Records)
+        Assert.Equal(4, Mailbox.Subjects("INBOX").Count)
+        My.Settings.Processlog = True
+        Assert.Equal(Expected, Scan(False, "test,127.0.0.1,110,test,False").Records)
+        Assert.Equal({"Lunch"}, Mailbox.Subjects("INBOX"))
+    End Sub
+
+    <Fact>
+    Public Sub WrongPasswordAndClosedPortFailWithTheirReasons()
+        For Each imap As Boolean In {True, False}
+            Dim port As String = IIf(imap, "143", "110")
+            Dim result As Outcome = Scan(imap, "test,127.0.0.1," & port & ",wrong,False")
+            Assert.False(result.Success)
+            Assert.StartsWith("Login Failed.", result.Errors)
+            result = Scan(imap, "test,127.0.0.1,1,test,False")
+            Assert.False(result.Success)
+            Assert.StartsWith("Connection failed.", result.Errors)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub SslPortsWork()
+        Mailbox.Seed({Mailbox.Hard})
+        My.Settings.Processlog = False
+        Assert.Equal({Expected(2)}, Scan(True, "test,127.0.0.1,993,test,True").Records)
+        Assert.Equal({Expected(2)}, Scan(False, "test,127.0.0.1,995,test,True").Records)
+    End Sub
+
+    <Fact>
+    Public Sub GeneralBounceReportsTheSender()
+        Mailbox.Seed({Mailbox.Plain("postmaster@example.org", "Returned mail", "The message could not be sent.")})
+        My.Settings.Processlog = False
+        Assert.Equal({"postmaster@example.org,General Bounce,test,Returned mail,The message could not be sent."}, Scan(False, "test,127.0.0.1,110,test,False").Records)
+    End Sub
+
+    <Fact>
+    Public Sub PopHelpersCountReadAndCheckTheAccount()
+        Mailbox.Seed({Mailbox.Hard, Mailbox.Ordinary})
+        Assert.Equal(2L, New GetCount().Returncount("test,127.0.0.1,110,test,False"))
+        Assert.Equal(0L, New GetCount().Returncount("test,127.0.0.1,110,wrong,False"))
+        Assert.Equal("successful", New ExtractAccount().Extractaccount("test", "127.0.0.1", "110", "test", False))
+        Assert.Equal("nothing", New ExtractAccount().Extractaccount("test", "127.0.0.1", "110", "wrong", False))
+        Assert.Equal("Settings for this account is valid.", CheckPopaccount.Checkpopaccount1("127.0.0.1", "test", "test", 110, False))
+        Assert.Equal("Please check your username and password.", CheckPopaccount.Checkpopaccount1("127.0.0.1", "test", "wrong", 110, False))
+        Assert.StartsWith("Invalid Server Name.", CheckPopaccount.Checkpopaccount1("127.0.0.1", "test", "test", 1, False))
+    End Sub
+End Class
