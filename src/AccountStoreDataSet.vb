@@ -37,7 +37,7 @@ Namespace AccountStoreDataSetTableAdapters
             If ClearBeforeFill Then table.Clear()
             Dim store As AccountStoreDataSet = Load()
             For Each row As DataRow In store.Table1.Rows
-                table.ImportRow(row)
+                table.Rows.Add(row.ItemArray)
             Next
             Return store.Table1.Rows.Count
         End Function

@@ -26,11 +26,13 @@ Public Module Dialogs
                 If TypeOf reply Is DialogResult Then
                     top.DialogResult = CType(reply, DialogResult)
                 ElseIf TypeOf reply Is String Then
-                    Dim boxes As List(Of Control) = AllControls(top)
-                    boxes.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = CStr(reply)
-                    boxes.OfType(Of Button)().First(Function(b) b.Text.Contains("Open") OrElse b.Text.Contains("Save")).PerformClick()
+                    Later(Sub()
+                              Dim boxes As List(Of Control) = AllControls(top)
+                              boxes.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = CStr(reply)
+                              boxes.OfType(Of Button)().First(Function(b) b.Text.Contains("Open") OrElse b.Text.Contains("Save")).PerformClick()
+                          End Sub)
                 Else
-                    CType(reply, Action(Of Form))(top)
+                    Later(Sub() CType(reply, Action(Of Form))(top))
                 End If
             End Sub
         timer.Start()
@@ -42,6 +44,20 @@ Public Module Dialogs
         End Try
         Return messages
     End Function
+
+    ''' <summary>
+    ''' Runs work from a timer of its own, so that the windows it opens are answered by the next tick
+    ''' (a timer does not tick while its own handler runs), in the same context as the test: there
+    ''' the default form instances are the test's own.
+    ''' </summary>
+    Private Sub Later(ByVal work As Action)
+        Dim once As New Timer With {.Interval = 1}
+        AddHandler once.Tick, Sub()
+                                  once.Dispose()
+                                  work()
+                              End Sub
+        once.Start()
+    End Sub
 
     ''' <summary>Runs the message loop until the condition holds, 60 seconds at most.</summary>
     Public Sub Pump(ByVal condition As Func(Of Boolean))

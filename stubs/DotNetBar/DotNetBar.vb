@@ -324,8 +324,12 @@ Namespace DevComponents.DotNetBar.Controls
         Public ReadOnly Property Border As New ElementStyle
     End Class
 
+    ''' <summary>Has no row for adding: under Mono, a grid with one loses the rows of its bound list.</summary>
     Public Class DataGridViewX
         Inherits DataGridView
+        Public Sub New()
+            AllowUserToAddRows = False
+        End Sub
     End Class
 
     Public Class DataGridViewButtonXColumn
