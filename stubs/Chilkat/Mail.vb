@@ -92,9 +92,35 @@ Namespace Chilkat
         Public Property PercentDone As Integer
     End Class
 
+    ''' <summary>What the POP3 and IMAP components share.</summary>
+    Public MustInherit Class MailComponent
+        Public Property ConnectTimeout As Integer
+        Public Property ReadTimeout As Integer
+        Public Property EnableEvents As Boolean
+        Public Property LastErrorText As String = ""
+
+        Public Function UnlockComponent(ByVal unlockCode As String) As Boolean
+            Return False
+        End Function
+
+        Protected Function Fail(ByVal ex As Exception) As Boolean
+            LastErrorText = ex.Message
+            Return False
+        End Function
+
+        ''' <summary>Connects without verifying the server's certificate.</summary>
+        Protected Sub Open(ByVal service As MailService, ByVal host As String, ByVal port As Integer, ByVal ssl As Boolean)
+            service.ServerCertificateValidationCallback = Function(s, c, ch, e) True
+            If ConnectTimeout > 0 Then service.Timeout = ConnectTimeout * 1000
+            service.Connect(host, port, If(ssl, SecureSocketOptions.SslOnConnect, SecureSocketOptions.None))
+            If ReadTimeout > 0 Then service.Timeout = ReadTimeout * 1000
+        End Sub
+    End Class
+
     ''' <summary>POP3 over MailKit. The session opened by VerifyPopConnection or the first call
     ''' stays open until Pop3EndSession, which also commits the deletions marked in it.</summary>
     Public Class MailMan
+        Inherits MailComponent
         Implements IDisposable
         Private client As Pop3Client
         Private uids As IList(Of String)
@@ -104,48 +130,32 @@ Namespace Chilkat
         Public Property PopSsl As Boolean
         Public Property PopUsername As String
         Public Property PopPassword As String
-        Public Property ConnectTimeout As Integer
-        Public Property ReadTimeout As Integer
-        Public Property EnableEvents As Boolean
         Public Property HttpProxyHostname As String
         Public Property HttpProxyPort As Integer
         Public Property HttpProxyAuthMethod As String
         Public Property HttpProxyUsername As String
         Public Property HttpProxyPassword As String
-        Public Property LastErrorText As String = ""
 
-        Public Function UnlockComponent(ByVal unlockCode As String) As Boolean
-            Return False
-        End Function
-
-        Private Function Fail(ByVal ex As Exception) As Boolean
-            LastErrorText = ex.Message
-            Return False
-        End Function
-
-        Private Sub Open()
+        Private Sub OpenSession()
             Pop3EndSession()
             client = New Pop3Client()
-            client.ServerCertificateValidationCallback = Function(s, c, ch, e) True
-            If ConnectTimeout > 0 Then client.Timeout = ConnectTimeout * 1000
             If Not String.IsNullOrEmpty(HttpProxyHostname) Then
                 client.ProxyClient = If(String.IsNullOrEmpty(HttpProxyUsername),
                     New HttpProxyClient(HttpProxyHostname, HttpProxyPort),
                     New HttpProxyClient(HttpProxyHostname, HttpProxyPort, New System.Net.NetworkCredential(HttpProxyUsername, HttpProxyPassword)))
             End If
-            client.Connect(MailHost, MailPort, If(PopSsl, SecureSocketOptions.SslOnConnect, SecureSocketOptions.None))
-            If ReadTimeout > 0 Then client.Timeout = ReadTimeout * 1000
+            Open(client, MailHost, MailPort, PopSsl)
         End Sub
 
         Private Function Session() As Pop3Client
-            If client Is Nothing OrElse Not client.IsConnected Then Open()
+            If client Is Nothing OrElse Not client.IsConnected Then OpenSession()
             If Not client.IsAuthenticated Then client.Authenticate(PopUsername, PopPassword)
             Return client
         End Function
 
         Public Function VerifyPopConnection() As Boolean
             Try
-                Open()
+                OpenSession()
                 Return True
             Catch ex As Exception
                 Return Fail(ex)
@@ -246,34 +256,19 @@ Namespace Chilkat
 
     ''' <summary>IMAP over MailKit, one selected mailbox at a time.</summary>
     Public Class Imap
+        Inherits MailComponent
         Implements IDisposable
         Private client As ImapClient
         Private selected As IMailFolder
         Public Event OnPercentDone(ByVal sender As Object, ByVal args As PercentDoneEventArgs)
         Public Property Port As Integer = 143
         Public Property Ssl As Boolean
-        Public Property ConnectTimeout As Integer
-        Public Property ReadTimeout As Integer
         Public Property AutoDownloadAttachments As Boolean
-        Public Property EnableEvents As Boolean
-        Public Property LastErrorText As String = ""
-
-        Public Function UnlockComponent(ByVal unlockCode As String) As Boolean
-            Return False
-        End Function
-
-        Private Function Fail(ByVal ex As Exception) As Boolean
-            LastErrorText = ex.Message
-            Return False
-        End Function
 
         Public Function Connect(ByVal host As String) As Boolean
             Try
                 client = New ImapClient()
-                client.ServerCertificateValidationCallback = Function(s, c, ch, e) True
-                If ConnectTimeout > 0 Then client.Timeout = ConnectTimeout * 1000
-                client.Connect(host, Port, If(Ssl, SecureSocketOptions.SslOnConnect, SecureSocketOptions.None))
-                If ReadTimeout > 0 Then client.Timeout = ReadTimeout * 1000
+                Open(client, host, Port, Ssl)
                 Return True
             Catch ex As Exception
                 Return Fail(ex)
