@@ -7,7 +7,7 @@ Public Class ScanTests
     End Class
 
     ''' <summary>Runs one scanner as the main window does and keeps what it reports.</summary>
-    Private Function Scan(ByVal imap As Boolean, ByVal detail As String) As Outcome
+    Private Function Scan(ByVal imap As Boolean, ByVal detail As String, Optional ByVal cancel As Boolean = False) As Outcome
         Dim result As New Outcome
         Dim keep = Sub(list As Chilkat.StringArray)
                        For i As Integer = 0 To list.Count - 1
@@ -15,13 +15,16 @@ Public Class ScanTests
                        Next
                    End Sub
         Dim scanner As Object
+        Dim halt = Sub(progress As String, totalcon As Boolean, actprog As Boolean) If cancel Then scanner.Cancelcurrenttask = True
         If imap Then
             Dim imapScanner As New GetEmailFromAccount(detail)
             AddHandler imapScanner.Sendresult, keep
+            AddHandler imapScanner.Sendprogress, halt
             scanner = imapScanner
         Else
             Dim popScanner As New GetEmailFromAccountPop(detail)
             AddHandler popScanner.Sendresult, keep
+            AddHandler popScanner.Sendprogress, halt
             scanner = popScanner
         End If
         scanner.Getemailbundle()
@@ -83,10 +86,26 @@ Public Class ScanTests
     End Sub
 
     <Fact>
-    Public Sub GeneralBounceReportsTheSender()
-        Mailbox.Seed({Mailbox.Plain("postmaster@example.org", "Returned mail", "The message could not be sent.")})
+    Public Sub LaterBatchesAreScannedAndGeneralBounceReportsTheSender()
+        Dim mails As New List(Of String)(Enumerable.Repeat(Mailbox.Ordinary, 11))
+        mails.Add(Mailbox.Plain("postmaster@example.org", "Returned mail, sorry", "It could not be sent, really."))
+        Mailbox.Seed(mails.ToArray())
         My.Settings.Processlog = False
-        Assert.Equal({"postmaster@example.org,General Bounce,test,Returned mail,The message could not be sent."}, Scan(False, "test,127.0.0.1,110,test,False").Records)
+        Dim record As String = "postmaster@example.org,General Bounce,test,Returned mail  sorry,It could not be sent  really."
+        Assert.Equal({record}, Scan(False, "test,127.0.0.1,110,test,False").Records)
+        Assert.Equal({record}, Scan(True, Mailbox.Detail).Records)
+    End Sub
+
+    <Fact>
+    Public Sub CancelStopsTheRunningScan()
+        Mailbox.Seed({Mailbox.Hard})
+        Dim result As Outcome = Scan(False, "test,127.0.0.1,110,test,False", True)
+        Assert.Equal("Task cancelled.", result.Errors)
+        Assert.Empty(result.Records)
+        result = Scan(True, Mailbox.Detail, True)
+        Assert.False(result.Success)
+        Assert.Equal("Task Cancelled", result.Errors)
+        Assert.Empty(result.Records)
     End Sub
 
     <Fact>

@@ -58,6 +58,7 @@ service pop3-login {
   }
 }
 CONF
+service dovecot stop >/dev/null 2>&1 || true
 dovecot -c "$DIR/dovecot.conf" </dev/null >/dev/null 2>&1
 for i in $(seq 50); do
   (exec 3<>/dev/tcp/127.0.0.1/143) 2>/dev/null && exit 0
