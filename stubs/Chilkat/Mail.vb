@@ -138,6 +138,7 @@ Namespace Chilkat
 
         Private Sub OpenSession()
             Pop3EndSession()
+            If client IsNot Nothing Then client.Dispose()
             client = New Pop3Client()
             If Not String.IsNullOrEmpty(HttpProxyHostname) Then
                 client.ProxyClient = If(String.IsNullOrEmpty(HttpProxyUsername),
@@ -212,7 +213,7 @@ Namespace Chilkat
             End Try
         End Function
 
-        ''' <summary>Headers of every message, with the first lines of each body.</summary>
+        ''' <summary>Headers of every message; no body lines are read.</summary>
         Public Function GetAllHeaders(ByVal numBodyLines As Integer) As EmailBundle
             Try
                 Dim pop = Session()
