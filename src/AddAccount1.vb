@@ -10,6 +10,13 @@ Public Class AddAccount1
         End If
         Dim adapter As New AccountStoreDataSetTableAdapters.Table1TableAdapter
         adapter.Insert(TextBoxX1.Text, Crypto.Encrypt(TextBoxX2.Text, "astgd"), TextBoxX3.Text, IntegerInput1.Value, CheckBoxX1.Checked.ToString, IIf(ComboBoxEx1.SelectedIndex = 0, "IMAP", "POP"), "", "")
+        ' The dialog is a default instance: cleared, so the next Add starts empty.
+        TextBoxX1.Text = ""
+        TextBoxX2.Text = ""
+        TextBoxX3.Text = ""
+        IntegerInput1.Value = 110
+        CheckBoxX1.Checked = False
+        ComboBoxEx1.SelectedIndex = 1
         Me.Close()
     End Sub
 

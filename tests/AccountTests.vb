@@ -8,8 +8,10 @@ Public Class AccountTests
         IO.File.Delete(Table1TableAdapter.DataFile)
     End Sub
 
+    ''' <summary>Clicks the text of the row's first cell with the mouse.</summary>
     Friend Shared Sub ClickCell(ByVal grid As DataGridView, ByVal row As Integer)
-        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, row)})
+        Dim cell As Rectangle = grid.GetCellDisplayRectangle(0, row, False)
+        Dialogs.Click(grid, New Point(cell.Left + 10, cell.Top + cell.Height \ 2))
     End Sub
 
     Friend Shared Function Cells(ByVal item As ListViewItem) As String()
@@ -54,6 +56,14 @@ Public Class AccountTests
                                 End Sub))
         Assert.Equal({"Please enter the account name, password and server."}, shown)
         Assert.Equal({"x@y", Crypto.Encrypt("pw", "astgd"), "127.0.0.1", "110", "False", "IMAP", "", ""}, form.AccountStoreDataSet.Table1.Rows.Cast(Of DataRow).Single().ItemArray)
+        Dim reopened As String = Nothing
+        Dialogs.Answer(Sub() form.ButtonItem1.PerformClick(),
+            New Action(Of Form)(Sub(f)
+                                    Dim dialog As AddAccount1 = CType(f, AddAccount1)
+                                    reopened = dialog.TextBoxX1.Text & dialog.TextBoxX2.Text & dialog.TextBoxX3.Text & "," & dialog.ComboBoxEx1.SelectedIndex
+                                    dialog.ButtonX3.PerformClick()
+                                End Sub))
+        Assert.Equal(",1", reopened)
     End Sub
 
     <Fact>
@@ -121,7 +131,10 @@ Public Class AccountTests
         Store.Insert("s@y", Crypto.Encrypt("pw", "astgd"), "127.0.0.1", "995", "True", "POP", "", "")
         Dim form As SelectAccount = Page()
         Dim shown As List(Of String) = Dialogs.Answer(Sub() MainForm.ButtonItem4.PerformClick(),
-            New Action(Of Form)(Sub(f) ClickCell(CType(f, AccountStore).DataGridViewX1, 0)), DialogResult.OK)
+            New Action(Of Form)(Sub(f)
+                                    ClickCell(CType(f, AccountStore).DataGridViewX1, 0)
+                                    f.Close()
+                                End Sub), DialogResult.OK)
         Assert.Equal({"Successfully added for extraction."}, shown)
         Assert.Equal({"s@y", "127.0.0.1", "995", Crypto.Encrypt("pw", "astgd"), "True", "N/A", "N/A", "POP"}, Cells(form.ListViewEx2.Items(0)))
     End Sub

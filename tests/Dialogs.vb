@@ -68,6 +68,15 @@ Public Module Dialogs
         Loop
     End Sub
 
+    ''' <summary>Clicks the control at the point as the mouse does: its window gets the move, button
+    ''' down and button up messages.</summary>
+    Public Sub Click(ByVal control As Control, ByVal point As Point)
+        Dim wndProc As MethodInfo = GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+        For Each code As Integer In {&H200, &H201, &H202}
+            wndProc.Invoke(control, {Message.Create(control.Handle, code, New IntPtr(If(code = &H201, 1, 0)), New IntPtr((point.Y << 16) Or point.X))})
+        Next
+    End Sub
+
     Private Function AllControls(ByVal parent As Control) As List(Of Control)
         Dim found As New List(Of Control)
         For Each child As Control In parent.Controls

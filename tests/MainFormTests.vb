@@ -9,6 +9,28 @@ Public Class MainFormTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub FreeVersionOfferOpensBothPagesAndStaysOpen()
+        Dim opened As String = IO.Path.GetTempFileName()
+        Dim browser As String = opened & ".sh"
+        IO.File.WriteAllText(browser, "#!/bin/sh" & vbLf & "echo ""$1"" >> " & opened & vbLf)
+        Process.Start("chmod", "+x " & browser).WaitForExit()
+        Environment.SetEnvironmentVariable("BROWSER", browser)
+        Dim stayed As Boolean
+        My.Forms.MainForm = Nothing
+        Dialogs.Answer(Sub() MainForm.Show(),
+            New Action(Of Form)(Sub(f)
+                                    Dim offer As FreeVersionNotification = CType(f, FreeVersionNotification)
+                                    offer.ButtonX2.PerformClick()
+                                    offer.ButtonX3.PerformClick()
+                                    stayed = offer.Visible
+                                    offer.ButtonX1.PerformClick()
+                                End Sub))
+        Dialogs.Pump(Function() IO.File.ReadAllLines(opened).Length = 2)
+        Assert.True(stayed)
+        Assert.Equal({"http://www.trialpay.com/productpage/?c=YOUR_CAMPAIGN_ID&tid=YOUR_TRACKING_ID", "http://www.vendorshop.example/BuyNow.aspx"}, IO.File.ReadAllLines(opened).OrderBy(Function(line) line))
+    End Sub
+
     ''' <summary>The main window, shown with its free-version offer answered Not Now.</summary>
     Private Function Window() As MainForm
         My.Forms.MainForm = Nothing
@@ -48,20 +70,26 @@ Public Class MainFormTests
         Assert.Equal(4, Mailbox.Subjects("INBOX").Count)
 
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "bounce-results-" & Guid.NewGuid().ToString("N") & ".txt")
+        Dim faults As New List(Of String)
         Dim shown As List(Of String) = Dialogs.Answer(Sub() form.ButtonItem3.PerformClick(),
             New Action(Of Form)(Sub(f)
                                     Dim dialog As SavingDialog = CType(f, SavingDialog)
                                     For Each panel As DevComponents.DotNetBar.ItemPanel In {dialog.ItemPanel1, dialog.ItemPanel2, dialog.ItemPanel3, dialog.ItemPanel4}
-                                        For Each item As Object In panel.Items
-                                            If TypeOf item Is DevComponents.DotNetBar.CheckBoxItem Then item.Checked = item.Tooltip = "Hard Bounce"
+                                        For Each box As DevComponents.DotNetBar.CheckBoxItem In panel.Items.OfType(Of DevComponents.DotNetBar.CheckBoxItem)()
+                                            If box.Placement <> ToolStripItemPlacement.Main OrElse panel.Top + box.Bounds.Bottom > panel.Parent.ClientSize.Height Then faults.Add(box.Tooltip & " out of sight")
+                                            Dim wanted As Boolean = box.Tooltip = "Hard Bounce" OrElse box.Tooltip = "Auto-Reply"
+                                            If box.Checked <> wanted Then Dialogs.Click(panel, New Point(box.Bounds.Left + 5, box.Bounds.Top + box.Bounds.Height \ 2))
+                                            If box.Checked <> wanted Then faults.Add(box.Tooltip & " not flipped")
                                         Next
                                     Next
                                     dialog.ButtonX1.PerformClick()
                                 End Sub),
             file, DialogResult.OK)
-        Assert.Equal({"2 record(s) saved."}, shown)
+        Assert.Empty(faults)
+        Assert.Equal({"4 record(s) saved."}, shown)
         Dim hard As String = "gone@example.com,Hard Bounce,test,Delivery Status Notification 5.1.1,smtp; 5.1.1 mailbox says no"
-        Assert.Equal({hard, hard}, IO.File.ReadAllLines(file))
+        Dim away As String = "away@example.com,Auto-Reply,test,Out of Office: Re: News,I am away this week."
+        Assert.Equal({away, away, hard, hard}, IO.File.ReadAllLines(file).OrderBy(Function(line) line))
     End Sub
 
     <Fact>

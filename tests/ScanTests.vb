@@ -97,6 +97,18 @@ Public Class ScanTests
     End Sub
 
     <Fact>
+    Public Sub SubjectWordsDecideAndAReportWithoutRecipientKeepsItsType()
+        Dim newsletter As String = Mailbox.Plain("news@example.com", "Weekly news", "Hello. To unsubscribe click here.")
+        Dim unsubscribe As String = Mailbox.Plain("friend@example.com", "unsubscribe", "please.")
+        Dim noRecipient As String = Mailbox.Dsn("x", "5.1.1").Replace("Final-Recipient: rfc822; x" & vbCrLf, "")
+        Mailbox.Seed({newsletter, unsubscribe, noRecipient})
+        My.Settings.Processlog = True
+        Assert.Equal({",Hard Bounce,test,Delivery Status Notification 5.1.1,smtp; 5.1.1 mailbox says no",
+                      "friend@example.com,Unsubscribe Request,test,unsubscribe,please."}, Scan(False, "test,127.0.0.1,110,test,False").Records)
+        Assert.Equal({"Weekly news"}, Mailbox.Subjects("INBOX"))
+    End Sub
+
+    <Fact>
     Public Sub CancelStopsTheRunningScan()
         Mailbox.Seed({Mailbox.Hard})
         Dim result As Outcome = Scan(False, "test,127.0.0.1,110,test,False", True)

@@ -21,7 +21,7 @@ Namespace Chilkat
         ''' <summary>True when the email is a bounce; BounceType, BounceAddress and BounceData then
         ''' tell of it. A delivery-status report gives its failed recipient and diagnostic: status
         ''' 5.7.x is Mail Blocked (5), other 5.x.x Hard (1), 4.x.x Soft (2). Otherwise words of the
-        ''' subject and body decide.</summary>
+        ''' subject decide; the body gives the address of a blocked or undeliverable mail.</summary>
         Public Function ExamineEmail(ByVal email As Email) As Boolean
             _BounceType = 0
             _BounceAddress = ""
@@ -39,14 +39,14 @@ Namespace Chilkat
                     Else
                         Continue For
                     End If
-                    _BounceAddress = Regex.Replace(If(group("Final-Recipient"), group("Original-Recipient")), "^\s*[\w-]+\s*;", "").Trim()
+                    _BounceAddress = Regex.Replace(If(group("Final-Recipient"), If(group("Original-Recipient"), "")), "^\s*[\w-]+\s*;", "").Trim()
                     _BounceData = OneLine(If(group("Diagnostic-Code"), status))
                     Return True
                 Next
             End If
 
             Dim body = If(email.Message.TextBody, If(email.Message.HtmlBody, ""))
-            Dim words = (email.Subject & " " & body).ToLowerInvariant()
+            Dim words = email.Subject.ToLowerInvariant()
             Dim found = Regex.Match(body, "[\w.+-]+@[\w-]+(\.[\w-]+)+")
             _BounceData = OneLine(body)
             If _BounceData.Length > 200 Then _BounceData = _BounceData.Substring(0, 200)

@@ -94,8 +94,15 @@ Namespace DevComponents.DotNetBar
         End Sub
     End Class
 
+    ''' <summary>Scales its client area as its controls: Mono scales the whole window with the border
+    ''' that it guesses before the window exists, so the bottom of a scaled form was cut off.</summary>
     Public Class Office2007Form
         Inherits Form
+        Protected Overrides Sub ScaleControl(ByVal factor As SizeF, ByVal specified As BoundsSpecified)
+            Dim client As Size = ClientSize
+            MyBase.ScaleControl(factor, specified)
+            ClientSize = New Size(CInt(client.Width * factor.Width), CInt(client.Height * factor.Height))
+        End Sub
     End Class
 
     Public Class LabelX
@@ -204,10 +211,21 @@ Namespace DevComponents.DotNetBar
         End Sub
     End Class
 
+    ''' <summary>Shows its state as a tick box image, which a plain ToolStrip does not draw.</summary>
     Public Class CheckBoxItem
         Inherits BaseItem
         Public Sub New()
             CheckOnClick = True
+            ImageScaling = ToolStripItemImageScaling.None
+            OnCheckedChanged(EventArgs.Empty)
+        End Sub
+        Protected Overrides Sub OnCheckedChanged(ByVal e As EventArgs)
+            Dim box As New Bitmap(13, 13)
+            Using g As Graphics = Graphics.FromImage(box)
+                ControlPaint.DrawCheckBox(g, 0, 0, 13, 13, If(Checked, ButtonState.Checked, ButtonState.Normal) Or ButtonState.Flat)
+            End Using
+            Image = box
+            MyBase.OnCheckedChanged(e)
         End Sub
     End Class
 
@@ -239,7 +257,8 @@ Namespace DevComponents.DotNetBar
         End Sub
     End Class
 
-    ''' <summary>Lists LabelItem and CheckBoxItem items one under another.</summary>
+    ''' <summary>Lists LabelItem and CheckBoxItem items one under another, in its designed size; items
+    ''' that don't fit start a next column instead of an overflow menu.</summary>
     Public Class ItemPanel
         Inherits ToolStrip
         Public ReadOnly Property BackgroundStyle As New ElementStyle
@@ -251,7 +270,9 @@ Namespace DevComponents.DotNetBar
         Public Sub New()
             MyBase.New(New ToolStripItem() {})
             Dock = DockStyle.None
-            LayoutStyle = ToolStripLayoutStyle.VerticalStackWithOverflow
+            AutoSize = False
+            LayoutStyle = ToolStripLayoutStyle.Flow
+            CType(LayoutSettings, FlowLayoutSettings).FlowDirection = FlowDirection.TopDown
             GripStyle = ToolStripGripStyle.Hidden
         End Sub
     End Class
@@ -264,7 +285,7 @@ End Namespace
 
 Namespace DevComponents.DotNetBar.Metro
     Public Class MetroForm
-        Inherits Form
+        Inherits DevComponents.DotNetBar.Office2007Form
     End Class
 End Namespace
 
@@ -324,11 +345,19 @@ Namespace DevComponents.DotNetBar.Controls
         Public ReadOnly Property Border As New ElementStyle
     End Class
 
-    ''' <summary>Has no row for adding: under Mono, a grid with one loses the rows of its bound list.</summary>
+    ''' <summary>Has no row for adding: under Mono, a grid with one loses the rows of its bound list.
+    ''' An empty cell shows its column's NullValue text, which Mono neither draws nor makes clickable.</summary>
     Public Class DataGridViewX
         Inherits DataGridView
         Public Sub New()
             AllowUserToAddRows = False
+        End Sub
+        Protected Overrides Sub OnCellFormatting(ByVal e As DataGridViewCellFormattingEventArgs)
+            MyBase.OnCellFormatting(e)
+            If e.ColumnIndex >= 0 AndAlso (e.Value Is Nothing OrElse IsDBNull(e.Value)) AndAlso TypeOf Columns(e.ColumnIndex).DefaultCellStyle.NullValue Is String Then
+                e.Value = Columns(e.ColumnIndex).DefaultCellStyle.NullValue
+                e.FormattingApplied = True
+            End If
         End Sub
     End Class
 
