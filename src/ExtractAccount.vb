@@ -10,6 +10,8 @@ Public Class ExtractAccount
         MailServer.MailHost = popserver
         MailServer.PopUsername = mailaccount
         MailServer.PopPassword = poppassword
+        MailServer.MailPort = popport
+        MailServer.PopSsl = popssl
         bundle = MailServer.GetAllHeaders(0)
         If bundle Is Nothing Then
             Return "nothing"

@@ -1,7 +1,6 @@
 Public Class GetCount
     ''' <summary>
-    ''' Expects "user,host,port,password,ssl", but the port field is not read here. Any failure
-    ''' returns 0, so 0 can also mean an error.
+    ''' Expects "user,host,port,password,ssl". Any failure returns 0, so 0 can also mean an error.
     ''' </summary>
     Public Function Returncount(ByVal maildetail As String) As Long
         Try
@@ -16,6 +15,8 @@ Public Class GetCount
             mailman.MailHost = host
             mailman.PopUsername = username
             mailman.PopPassword = pass
+            mailman.MailPort = arrdetail(2)
+            mailman.PopSsl = ssl
             Dim cnt As Long = mailman.GetMailboxCount()
             Return cnt
         Catch

@@ -138,7 +138,7 @@ Public Class SelectAccount
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class

@@ -124,6 +124,7 @@ Public Class GetEmailFromAccountPop : Implements IDisposable
                 errordetail = "Error occured" & vbCrLf & mailman.LastErrorText
                 RaiseEvent Sendnotice(username & ": 0 email found in ")
                 success = False
+                mailman.Pop3EndSession()
                 Exit Sub
             End If
             RaiseEvent Sendnotice(username & ": " & CStr(endindex + 1) & "/" & CStr(iCount) & " email(s) extracted for processing from inbox")

@@ -127,6 +127,11 @@ Public Class ScanTests
         Assert.Equal(0L, New GetCount().Returncount("test,127.0.0.1,110,wrong,False"))
         Assert.Equal("successful", New ExtractAccount().Extractaccount("test", "127.0.0.1", "110", "test", False))
         Assert.Equal("nothing", New ExtractAccount().Extractaccount("test", "127.0.0.1", "110", "wrong", False))
+        ' The port and SSL fields are used: the SSL port answers, and the plain port refuses TLS.
+        Assert.Equal(2L, New GetCount().Returncount("test,127.0.0.1,995,test,True"))
+        Assert.Equal(0L, New GetCount().Returncount("test,127.0.0.1,110,test,True"))
+        Assert.Equal("successful", New ExtractAccount().Extractaccount("test", "127.0.0.1", "995", "test", True))
+        Assert.Equal("nothing", New ExtractAccount().Extractaccount("test", "127.0.0.1", "110", "test", True))
         Assert.Equal("Settings for this account is valid.", CheckPopaccount.Checkpopaccount1("127.0.0.1", "test", "test", 110, False))
         Assert.Equal("Please check your username and password.", CheckPopaccount.Checkpopaccount1("127.0.0.1", "test", "wrong", 110, False))
         Assert.StartsWith("Invalid Server Name.", CheckPopaccount.Checkpopaccount1("127.0.0.1", "test", "test", 1, False))
