@@ -11,15 +11,15 @@ Public Class AccountStore
             ' Column 0 is the link column whose empty cells show "Add This"; clicks in any other
             ' column do nothing.
             If e.ColumnIndex = 0 Then
-                Dim rowIndex As String = e.RowIndex
+                Dim rowIndex As Integer = e.RowIndex
                 Dim accountName, accountPassword, popServer, popPort, sslStr, typeStr As String
 
-                accountName = CType(Me.DataGridViewX1.Rows(rowIndex).Cells(1).Value, String)
-                accountPassword = CType(Me.DataGridViewX1.Rows(rowIndex).Cells(2).Value, String)
-                popServer = CType(Me.DataGridViewX1.Rows(rowIndex).Cells(3).Value, String)
-                popPort = CType(Me.DataGridViewX1.Rows(rowIndex).Cells(4).Value, String)
-                sslStr = CType(Me.DataGridViewX1.Rows(rowIndex).Cells(5).Value, String)
-                typeStr = CType(Me.DataGridViewX1.Rows(rowIndex).Cells(6).Value, String)
+                accountName = Me.DataGridViewX1.Rows(rowIndex).Cells(1).Value
+                accountPassword = Me.DataGridViewX1.Rows(rowIndex).Cells(2).Value
+                popServer = Me.DataGridViewX1.Rows(rowIndex).Cells(3).Value
+                popPort = Me.DataGridViewX1.Rows(rowIndex).Cells(4).Value
+                sslStr = Me.DataGridViewX1.Rows(rowIndex).Cells(5).Value
+                typeStr = Me.DataGridViewX1.Rows(rowIndex).Cells(6).Value
                 ' Queued in the list's column order, as SelectAccount's own Add To List does.
                 SelectAccount.ListViewEx2.Items.Add(New ListViewItem(New String() {accountName, popServer, popPort, accountPassword, sslStr, "N/A", "N/A", typeStr}))
 

@@ -15,11 +15,11 @@ Public Class SelectAccount
         ' MultiSelect is off, so at most one item can be selected.
         If Me.ListViewEx2.SelectedItems.Count > 0 Then
             Select Case MsgBox("Are you sure to delete the selected account?", MsgBoxStyle.YesNo)
-                Case Windows.Forms.DialogResult.Yes
+                Case MsgBoxResult.Yes
                     ' This removes the account only from the queue list; the saved account stays
                     ' in the table.
                     Me.ListViewEx2.SelectedItems.Item(0).Remove()
-                Case Windows.Forms.DialogResult.No
+                Case MsgBoxResult.No
 
             End Select
 
@@ -31,10 +31,10 @@ Public Class SelectAccount
     Private Sub DeleteAll_Executed(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteAll.Executed
         ' An empty list exits without a prompt.
         If Me.ListViewEx2.Items.Count > 0 Then
-            Dim res As System.Windows.Forms.DialogResult
+            Dim res As MsgBoxResult
             res = MsgBox("Are you sure to delete all account from list?", MsgBoxStyle.YesNo)
             Select Case res
-                Case Windows.Forms.DialogResult.Yes
+                Case MsgBoxResult.Yes
                     Me.ListViewEx2.Items.Clear()
             End Select
         End If
@@ -112,28 +112,28 @@ Public Class SelectAccount
         Try
             If (e.ColumnIndex = 0) Then
                 Dim TypeStr As String
-                Dim rowIndex As String = e.RowIndex
-                Dim mydat, sslStr, portStr, pstr, Actstr As String
-                Dim AddedIn As Integer
+                Dim rowIndex As Integer = e.RowIndex
+                Dim accountName, sslStr, accountPassword, popServer, popPort As String
+                Dim addedIndex As Integer
                 ' Cells follow the grid's column order: 1 AccName, 2 AccPass, 3 Popserver, 4
                 ' Popport, 5 EnableSSL, 6 Custom1.
-                mydat = DataGridViewX1.Rows(rowIndex).Cells(1).Value
-                portStr = DataGridViewX1.Rows(rowIndex).Cells(2).Value
-                pstr = DataGridViewX1.Rows(rowIndex).Cells(3).Value
-                Actstr = DataGridViewX1.Rows(rowIndex).Cells(4).Value
+                accountName = DataGridViewX1.Rows(rowIndex).Cells(1).Value
+                accountPassword = DataGridViewX1.Rows(rowIndex).Cells(2).Value
+                popServer = DataGridViewX1.Rows(rowIndex).Cells(3).Value
+                popPort = DataGridViewX1.Rows(rowIndex).Cells(4).Value
                 sslStr = DataGridViewX1.Rows(rowIndex).Cells(5).Value
                 TypeStr = DataGridViewX1.Rows(rowIndex).Cells(6).Value
-                ListViewEx2.Items.Add(mydat)
-                AddedIn = ListViewEx2.Items.Count - 1
+                ListViewEx2.Items.Add(accountName)
+                addedIndex = ListViewEx2.Items.Count - 1
                 ' Sub-items must be added in the list's column order (server, port, password, SSL,
                 ' Count, Done, Type) because the edit handler reads them back by index.
-                ListViewEx2.Items.Item(AddedIn).SubItems.Add(pstr)
-                ListViewEx2.Items.Item(AddedIn).SubItems.Add(Actstr)
-                ListViewEx2.Items.Item(AddedIn).SubItems.Add(portStr)
-                ListViewEx2.Items.Item(AddedIn).SubItems.Add(sslStr)
-                ListViewEx2.Items.Item(AddedIn).SubItems.Add("N/A")
-                ListViewEx2.Items.Item(AddedIn).SubItems.Add("N/A")
-                ListViewEx2.Items.Item(AddedIn).SubItems.Add(TypeStr)
+                ListViewEx2.Items.Item(addedIndex).SubItems.Add(popServer)
+                ListViewEx2.Items.Item(addedIndex).SubItems.Add(popPort)
+                ListViewEx2.Items.Item(addedIndex).SubItems.Add(accountPassword)
+                ListViewEx2.Items.Item(addedIndex).SubItems.Add(sslStr)
+                ListViewEx2.Items.Item(addedIndex).SubItems.Add("N/A")
+                ListViewEx2.Items.Item(addedIndex).SubItems.Add("N/A")
+                ListViewEx2.Items.Item(addedIndex).SubItems.Add(TypeStr)
                 MsgBox("Successfully added in queue list.")
             End If
 
