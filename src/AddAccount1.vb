@@ -21,7 +21,7 @@ Public Class AddAccount1
     End Sub
 
     Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
-        MsgBox(CheckPopaccount.Checkpopaccount1(TextBoxX3.Text, TextBoxX1.Text, TextBoxX2.Text, IntegerInput1.Value, CheckBoxX1.Checked))
+        MsgBox(CheckPopaccount.CheckAccount(TextBoxX3.Text, TextBoxX1.Text, TextBoxX2.Text, IntegerInput1.Value, CheckBoxX1.Checked))
     End Sub
 
     Private Sub ButtonX3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX3.Click

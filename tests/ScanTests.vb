@@ -132,8 +132,8 @@ Public Class ScanTests
         Assert.Equal(0L, New GetCount().Returncount("test,127.0.0.1,110,test,True"))
         Assert.Equal("successful", New ExtractAccount().Extractaccount("test", "127.0.0.1", "995", "test", True))
         Assert.Equal("nothing", New ExtractAccount().Extractaccount("test", "127.0.0.1", "110", "test", True))
-        Assert.Equal("Settings for this account is valid.", CheckPopaccount.Checkpopaccount1("127.0.0.1", "test", "test", 110, False))
-        Assert.Equal("Please check your username and password.", CheckPopaccount.Checkpopaccount1("127.0.0.1", "test", "wrong", 110, False))
-        Assert.StartsWith("Invalid Server Name.", CheckPopaccount.Checkpopaccount1("127.0.0.1", "test", "test", 1, False))
+        Assert.Equal("Settings for this account is valid.", CheckPopaccount.CheckAccount("127.0.0.1", "test", "test", 110, False))
+        Assert.Equal("Please check your username and password.", CheckPopaccount.CheckAccount("127.0.0.1", "test", "wrong", 110, False))
+        Assert.StartsWith("Invalid Server Name.", CheckPopaccount.CheckAccount("127.0.0.1", "test", "test", 1, False))
     End Sub
 End Class
