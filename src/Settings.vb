@@ -25,21 +25,21 @@ Public Class Settings
     Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
         ' Username and password are demanded only while Authentication Needed is checked.
         If CheckBoxX5.Checked = True Then
-            Dim err1 As Integer
+            Dim userMissing As Integer
             If TextBoxX2.Text IsNot Nothing AndAlso String.IsNullOrEmpty(TextBoxX2.Text) = True Then
-                err1 = 1
+                userMissing = 1
             Else
-                err1 = 0
+                userMissing = 0
             End If
-            Dim err2 As Integer
+            Dim passwordMissing As Integer
             If TextBoxX3.Text IsNot Nothing AndAlso String.IsNullOrEmpty(TextBoxX3.Text) = True Then
-                err2 = 1
+                passwordMissing = 1
             Else
-                err2 = 0
+                passwordMissing = 0
             End If
             ' Integer Or gives a nonzero result, read as True, when either field is empty, e.g. 1
             ' Or 0 = 1.
-            If err1 Or err2 Then
+            If userMissing Or passwordMissing Then
                 MsgBox("Please enter your Proxy username and proxy password as you checked Authentication Needed. You can also uncheck Authentication Needed.")
                 Exit Sub
             End If
