@@ -10,33 +10,29 @@ Public Class SavingDialog
         ' Cleared first so pressing again after the empty-selection warning does not add earlier
         ' picks twice.
         Me.savebouncecollection.Clear()
-        Dim b As Object
-        For Each b In Me.ItemPanel1.Items
+        For Each item As Object In Me.ItemPanel1.Items
             ' The Tooltip text, not the label, is what gets returned, so editing a tooltip changes
             ' the value handed back.
-            If TypeOf (b) Is CheckBoxItem AndAlso b.Checked = True Then
-                Me.savebouncecollection.Append(b.tooltip)
+            If TypeOf item Is CheckBoxItem AndAlso item.Checked = True Then
+                Me.savebouncecollection.Append(item.Tooltip)
             End If
         Next
 
-        Dim b1 As Object
-        For Each b1 In ItemPanel2.Items
-            If TypeOf b1 Is CheckBoxItem AndAlso b1.Checked = True Then
-                Me.savebouncecollection.Append(b1.tooltip)
+        For Each item As Object In ItemPanel2.Items
+            If TypeOf item Is CheckBoxItem AndAlso item.Checked = True Then
+                Me.savebouncecollection.Append(item.Tooltip)
             End If
         Next
 
-        Dim b2 As Object
-        For Each b2 In ItemPanel3.Items
-            If TypeOf b2 Is CheckBoxItem AndAlso b2.Checked = True Then
-                Me.savebouncecollection.Append(b2.tooltip)
+        For Each item As Object In ItemPanel3.Items
+            If TypeOf item Is CheckBoxItem AndAlso item.Checked = True Then
+                Me.savebouncecollection.Append(item.Tooltip)
             End If
         Next
 
-        Dim b3 As Object
-        For Each b3 In ItemPanel4.Items
-            If TypeOf b3 Is CheckBoxItem AndAlso b3.Checked = True Then
-                Me.savebouncecollection.Append(b3.tooltip)
+        For Each item As Object In ItemPanel4.Items
+            If TypeOf item Is CheckBoxItem AndAlso item.Checked = True Then
+                Me.savebouncecollection.Append(item.Tooltip)
             End If
         Next
 
