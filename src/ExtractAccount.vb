@@ -4,7 +4,7 @@ Public Class ExtractAccount
     Public Function Extractaccount(ByVal mailaccount As String, ByVal popserver As String, ByVal popport As String, ByVal poppassword As String, ByVal popssl As Boolean) As Object
         Dim bundle As EmailBundle
         Dim message As Email
-        Dim i As Long
+        Dim i As Integer
         Dim MailServer As New MailMan
         Dim success As Boolean = MailServer.UnlockComponent("YOUR_CHILKAT_UNLOCK_CODE")
         MailServer.MailHost = popserver
@@ -17,7 +17,7 @@ Public Class ExtractAccount
             Return "nothing"
         End If
         For i = 0 To bundle.MessageCount - 1
-            message = bundle.GetEmail(CInt(i))
+            message = bundle.GetEmail(i)
         Next
         Return "successful"
 

@@ -17,8 +17,7 @@ Public Class GetCount
             mailman.PopPassword = pass
             mailman.MailPort = arrdetail(2)
             mailman.PopSsl = ssl
-            Dim cnt As Long = mailman.GetMailboxCount()
-            Return cnt
+            Return mailman.GetMailboxCount()
         Catch
             Return 0
         End Try

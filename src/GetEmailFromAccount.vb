@@ -26,9 +26,8 @@ Public Class GetEmailFromAccount
     ''' says why.
     ''' </summary>
     Sub Getemailbundle()
-        Dim detail As String = maildetail
         Dim separated As Char() = {","}
-        Dim arrdetail As String() = detail.Split(separated)
+        Dim arrdetail As String() = maildetail.Split(separated)
         Dim user As String = arrdetail(0)
         Dim host As String = arrdetail(1)
         Dim port As String = arrdetail(2)
@@ -65,9 +64,7 @@ Public Class GetEmailFromAccount
             Exit Sub
         End If
         RaiseEvent Sendnotice(user & ": LogIn Successful")
-        Dim mdirectory As String = ""
-        Dim mmailbox As String = "*"
-        Dim boxes As Chilkat.Mailboxes = imap1.ListMailboxes(mdirectory, mmailbox)
+        Dim boxes As Chilkat.Mailboxes = imap1.ListMailboxes("", "*")
         If boxes Is Nothing Then
             errordetail = "No mailbox found." & vbCrLf & imap1.LastErrorText
             success = False

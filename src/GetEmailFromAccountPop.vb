@@ -35,10 +35,9 @@ Public Class GetEmailFromAccountPop : Implements IDisposable
     End Sub
     Public Sub Getemailbundle()
         Dim strarr() As String
-        Dim detailarr As String = maildetail
         ' maildetail must be "username,host,port,password,ssl" in that order; the fifth field is
         ' converted to Boolean, so it must read as True or False.
-        strarr = detailarr.Split(",")
+        strarr = maildetail.Split(",")
         Dim username As String = strarr(0)
         Dim hostname As String = strarr(1)
         Dim hostport As String = strarr(2)
@@ -142,11 +141,11 @@ Public Class GetEmailFromAccountPop : Implements IDisposable
                     Exit Sub
                 End If
                 Dim email As Chilkat.Email = emails.GetEmail(j)
-                Dim success3 As Boolean = detector.ExamineEmail(email)
+                Dim emailSuccess As Boolean = detector.ExamineEmail(email)
                 ' "test" marks an email with no reportable type. Types 7, 11, 14 and any unlisted
                 ' value keep it and are skipped without being reported or deleted.
                 bouncetypecurrentemail = "test"
-                If success3 = True Then
+                If emailSuccess = True Then
                     Select Case detector.BounceType
                         Case 1
                             ' Each result is one comma-separated line: address, type, account,
@@ -185,7 +184,7 @@ Public Class GetEmailFromAccountPop : Implements IDisposable
                     ' Only emails that produced a result line are deleted, and only when the
                     ' Processlog setting is on.
                     If My.Settings.Processlog = True Then
-                        success3 = mailman.DeleteEmail(email)
+                        emailSuccess = mailman.DeleteEmail(email)
                     End If
                 End If
             Next
